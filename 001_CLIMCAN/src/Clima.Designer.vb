@@ -175,7 +175,7 @@ Partial Class Clima
         Me.uiAxMetaDrawArchipielago.Dock = System.Windows.Forms.DockStyle.Fill
         Me.uiAxMetaDrawArchipielago.Location = New System.Drawing.Point(0, 0)
         Me.uiAxMetaDrawArchipielago.Name = "uiAxMetaDrawArchipielago"
-        Me.uiAxMetaDrawArchipielago.OcxState = CType(resources.GetObject("uiAxMetaDrawArchipielago.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.uiAxMetaDrawArchipielago.OcxState = CType(resources.GetObject("uiAxMetaDrawArchipielago.OcxState"), AxMetaDrawLib.AxMetaDraw.State)
         Me.uiAxMetaDrawArchipielago.Size = New System.Drawing.Size(295, 183)
         Me.uiAxMetaDrawArchipielago.TabIndex = 0
         '
@@ -433,7 +433,7 @@ Partial Class Clima
         Me.uiAxMetaDrawIsla.Dock = System.Windows.Forms.DockStyle.Fill
         Me.uiAxMetaDrawIsla.Location = New System.Drawing.Point(0, 0)
         Me.uiAxMetaDrawIsla.Name = "uiAxMetaDrawIsla"
-        Me.uiAxMetaDrawIsla.OcxState = CType(resources.GetObject("uiAxMetaDrawIsla.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.uiAxMetaDrawIsla.OcxState = CType(resources.GetObject("uiAxMetaDrawIsla.OcxState"), AxMetaDrawLib.AxMetaDraw.State)
         Me.uiAxMetaDrawIsla.Size = New System.Drawing.Size(460, 288)
         Me.uiAxMetaDrawIsla.TabIndex = 15
         '

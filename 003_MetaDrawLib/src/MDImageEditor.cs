@@ -164,7 +164,9 @@ namespace MetaDrawLib
     R2_COPYPEN = 13,
     R2_MERGEPENNOT = 14,
     R2_MERGEPEN = 15,
-    R2_WHITE = 16
+    R2_WHITE = 16,
+    meStrech = 17,
+    meImposed = 18
   }
 
   public enum C_DropMode

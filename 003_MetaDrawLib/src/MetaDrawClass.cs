@@ -498,5 +498,407 @@ namespace MetaDrawLib{
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		[System.Runtime.InteropServices.DispId(-552)]
 		public virtual extern void AboutBox();
+
+		[System.Runtime.InteropServices.DispId(1)]
+		public virtual extern System.Int32 Version { get; set; }
+
+		[System.Runtime.InteropServices.DispId(2)]
+		public virtual extern stdole.StdPicture Picture { get; set; }
+
+		[System.Runtime.InteropServices.DispId(3)]
+		public virtual extern stdole.StdPicture PictureClip { get; set; }
+
+		[System.Runtime.InteropServices.DispId(4)]
+		public virtual extern stdole.StdPicture PictureImage { get; set; }
+
+		[System.Runtime.InteropServices.DispId(5)]
+		public virtual extern C_PictureType PictureType { get; set; }
+
+		[System.Runtime.InteropServices.DispId(6)]
+		public virtual extern System.Boolean PictureChanged { get; set; }
+
+		[System.Runtime.InteropServices.DispId(7)]
+		public virtual extern System.Single PicXOfs { get; set; }
+
+		[System.Runtime.InteropServices.DispId(8)]
+		public virtual extern System.Single PicYOfs { get; set; }
+
+		[System.Runtime.InteropServices.DispId(9)]
+		public virtual extern System.Single PicXSize { get; set; }
+
+		[System.Runtime.InteropServices.DispId(10)]
+		public virtual extern System.Single PicYSize { get; set; }
+
+		[System.Runtime.InteropServices.DispId(11)]
+		public virtual extern System.Int32 PicLeft { get; set; }
+
+		[System.Runtime.InteropServices.DispId(12)]
+		public virtual extern System.Int32 PicTop { get; set; }
+
+		[System.Runtime.InteropServices.DispId(13)]
+		public virtual extern System.Int32 PicWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(14)]
+		public virtual extern System.Int32 PicHeight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(15)]
+		public virtual extern System.Single OrigWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(16)]
+		public virtual extern System.Single OrigHeight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(17)]
+		public virtual extern System.Int32 PictureOptions { get; set; }
+
+		[System.Runtime.InteropServices.DispId(18)]
+		public virtual extern System.Int16 HitSensitivity { get; set; }
+
+		[System.Runtime.InteropServices.DispId(19), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 PicBackColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(20), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 PicBorderColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(21)]
+		public virtual extern C_ScrollBars ScrollBars { get; set; }
+
+		[System.Runtime.InteropServices.DispId(22)]
+		public virtual extern System.Boolean ScrollCheck { get; set; }
+
+		[System.Runtime.InteropServices.DispId(23)]
+		public virtual extern C_ScrollMouse ScrollMouse { get; set; }
+
+		[System.Runtime.InteropServices.DispId(24)]
+		public virtual extern System.Boolean ScrollKeyboard { get; set; }
+
+		[System.Runtime.InteropServices.DispId(25)]
+		public virtual extern C_GridStyle GridShow { get; set; }
+
+		[System.Runtime.InteropServices.DispId(26)]
+		public virtual extern System.Boolean GridAlign { get; set; }
+
+		[System.Runtime.InteropServices.DispId(27)]
+		public virtual extern System.Int32 GridWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(28)]
+		public virtual extern System.Int32 GridHeight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(29)]
+		public virtual extern System.Single MarkerSize { get; set; }
+
+		[System.Runtime.InteropServices.DispId(30)]
+		public virtual extern stdole.StdPicture MouseCursor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(31)]
+		public virtual extern C_MousePointer MousePointer { get; set; }
+
+		[System.Runtime.InteropServices.DispId(32)]
+		public virtual extern C_AutoScale AutoScale { get; set; }
+
+		[System.Runtime.InteropServices.DispId(33)]
+		public virtual extern C_DropMode DropMode { get; set; }
+
+		[System.Runtime.InteropServices.DispId(34)]
+		public virtual extern C_EditMode EditMode { get; set; }
+
+		[System.Runtime.InteropServices.DispId(35)]
+		public virtual extern System.Int32 EditFlags { get; set; }
+
+		[System.Runtime.InteropServices.DispId(36)]
+		public virtual extern System.Int32 EventMask { get; set; }
+
+		[System.Runtime.InteropServices.DispId(37)]
+		public virtual extern System.Boolean HotSpots { get; set; }
+
+		[System.Runtime.InteropServices.DispId(38)]
+		public virtual extern System.Boolean Redraw { get; set; }
+
+		[System.Runtime.InteropServices.DispId(39)]
+		public virtual extern C_Repaint Repaint { get; set; }
+
+		[System.Runtime.InteropServices.DispId(40)]
+		public virtual extern C_OpenDraw OpenDraw { get; set; }
+
+		[System.Runtime.InteropServices.DispId(41)]
+		public virtual extern System.Boolean ShowInvisible { get; set; }
+
+		[System.Runtime.InteropServices.DispId(42)]
+		public virtual extern System.Single ClipLeft { get; set; }
+
+		[System.Runtime.InteropServices.DispId(43)]
+		public virtual extern System.Single ClipTop { get; set; }
+
+		[System.Runtime.InteropServices.DispId(44)]
+		public virtual extern System.Single ClipWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(45)]
+		public virtual extern System.Single ClipHeight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(46)]
+		public virtual extern System.Int32 ExportLeft { get; set; }
+
+		[System.Runtime.InteropServices.DispId(47)]
+		public virtual extern System.Int32 ExportTop { get; set; }
+
+		[System.Runtime.InteropServices.DispId(48)]
+		public virtual extern System.Int32 ExportWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(49)]
+		public virtual extern System.Int32 ExportHeight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(50)]
+		public virtual extern System.Int32 ExportOptions { get; set; }
+
+		[System.Runtime.InteropServices.DispId(51)]
+		public virtual extern System.Int32 ExportDC { get; set; }
+
+		[System.Runtime.InteropServices.DispId(52)]
+		public virtual extern System.Int32 hDC { get; set; }
+
+		[System.Runtime.InteropServices.DispId(53)]
+		public virtual extern System.Int32 hPal { get; set; }
+
+		[System.Runtime.InteropServices.DispId(54)]
+		public virtual extern C_DrawMode DrawMode { get; set; }
+
+		[System.Runtime.InteropServices.DispId(55)]
+		public virtual extern C_BackStyles BackStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(56), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 BackColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(57)]
+		public virtual extern C_LineStyle LineStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(58)]
+		public virtual extern System.Single LineWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(59), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 LineColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(60)]
+		public virtual extern C_FillStyle FillStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(61), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 FillColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(62)]
+		public virtual extern stdole.StdPicture FillPattern { get; set; }
+
+		[System.Runtime.InteropServices.DispId(63)]
+		public virtual extern System.Single FontOrient { get; set; }
+
+		[System.Runtime.InteropServices.DispId(64)]
+		public virtual extern System.Boolean FontBold { get; set; }
+
+		[System.Runtime.InteropServices.DispId(65)]
+		public virtual extern System.Boolean FontItalic { get; set; }
+
+		[System.Runtime.InteropServices.DispId(66)]
+		public virtual extern System.Boolean FontStrikethru { get; set; }
+
+		[System.Runtime.InteropServices.DispId(67)]
+		public virtual extern System.Boolean FontUnderline { get; set; }
+
+		[System.Runtime.InteropServices.DispId(68)]
+		public virtual extern System.Single FontSize { get; set; }
+
+		[System.Runtime.InteropServices.DispId(69)]
+		public virtual extern System.Single FontWidth { get; set; }
+
+		[System.Runtime.InteropServices.DispId(70)]
+		public virtual extern System.String FontName { get; set; }
+
+		[System.Runtime.InteropServices.DispId(71), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 TextColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(72)]
+		public virtual extern C_TextStyle TextStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(73)]
+		public virtual extern C_TextHAlign TextHAlign { get; set; }
+
+		[System.Runtime.InteropServices.DispId(74)]
+		public virtual extern C_TextVAlign TextVAlign { get; set; }
+
+		[System.Runtime.InteropServices.DispId(75)]
+		public virtual extern System.String Text { get; set; }
+
+		[System.Runtime.InteropServices.DispId(76)]
+		public virtual extern System.Int32 Current { get; set; }
+
+		[System.Runtime.InteropServices.DispId(77)]
+		public virtual extern C_Action Action { get; set; }
+
+		[System.Runtime.InteropServices.DispId(78)]
+		public virtual extern System.Int32 ObjNumber { get; set; }
+
+		[System.Runtime.InteropServices.DispId(79)]
+		public virtual extern System.String ObjTag { get; set; }
+
+		[System.Runtime.InteropServices.DispId(80)]
+		public virtual extern System.String ObjURL { get; set; }
+
+		[System.Runtime.InteropServices.DispId(81)]
+		public virtual extern System.Int16 ObjType { get; set; }
+
+		[System.Runtime.InteropServices.DispId(82)]
+		public virtual extern System.Int16 ObjStatus { get; set; }
+
+		[System.Runtime.InteropServices.DispId(83)]
+		public virtual extern System.Boolean ObjVisible { get; set; }
+
+		[System.Runtime.InteropServices.DispId(84)]
+		public virtual extern System.Int16 ObjHotSpot { get; set; }
+
+		[System.Runtime.InteropServices.DispId(85)]
+		public virtual extern System.Boolean ObjSelected { get; set; }
+
+		[System.Runtime.InteropServices.DispId(86)]
+		public virtual extern System.Boolean ObjOpened { get; set; }
+
+		[System.Runtime.InteropServices.DispId(87)]
+		public virtual extern System.Single ObjRotation { get; set; }
+
+		[System.Runtime.InteropServices.DispId(88)]
+		public virtual extern C_ObjMove ObjMove { get; set; }
+
+		[System.Runtime.InteropServices.DispId(89)]
+		public virtual extern System.Int32 ObjLeft { get; set; }
+
+		[System.Runtime.InteropServices.DispId(90)]
+		public virtual extern System.Int32 ObjTop { get; set; }
+
+		[System.Runtime.InteropServices.DispId(91)]
+		public virtual extern System.Int32 ObjRight { get; set; }
+
+		[System.Runtime.InteropServices.DispId(92)]
+		public virtual extern System.Int32 ObjBottom { get; set; }
+
+		[System.Runtime.InteropServices.DispId(93)]
+		public virtual extern C_GradientStyle GradientStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(94)]
+		public virtual extern stdole.StdPicture BackPicture { get; set; }
+
+		[System.Runtime.InteropServices.DispId(95)]
+		public virtual extern C_BackPictureAlignment BackPictureAlignment { get; set; }
+
+		[System.Runtime.InteropServices.DispId(96)]
+		public virtual extern System.Boolean TransparentBackground { get; set; }
+
+		[System.Runtime.InteropServices.DispId(97)]
+		public virtual extern System.String WebTargetFrame { get; set; }
+
+		[System.Runtime.InteropServices.DispId(98)]
+		public virtual extern System.String WebURLBase { get; set; }
+
+		[System.Runtime.InteropServices.DispId(135)]
+		public virtual extern System.Int16 PictureTarget { get; set; }
+
+		[System.Runtime.InteropServices.DispId(136)]
+		public virtual extern System.Int16 ObjTagsCount { get; set; }
+
+		[System.Runtime.InteropServices.DispId(139)]
+		public virtual extern System.Int32 LinkLabel { get; set; }
+
+		[System.Runtime.InteropServices.DispId(145)]
+		public virtual extern System.Int16 ObjShadow { get; set; }
+
+		[System.Runtime.InteropServices.DispId(146), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 ObjShadowColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(147)]
+		public virtual extern System.Int32 ObjShadowOfsX { get; set; }
+
+		[System.Runtime.InteropServices.DispId(148)]
+		public virtual extern System.Int32 ObjShadowOfsY { get; set; }
+
+		[System.Runtime.InteropServices.DispId(149)]
+		public virtual extern System.Int16 UndoLevels { get; set; }
+
+		[System.Runtime.InteropServices.DispId(150)]
+		public virtual extern System.Boolean UndoGrouping { get; set; }
+
+		[System.Runtime.InteropServices.DispId(157)]
+		public virtual extern C_Modification Modifications { get; set; }
+
+		[System.Runtime.InteropServices.DispId(158)]
+		public virtual extern System.Single DXFScaleFactor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(162)]
+		public virtual extern System.Int16 ObjLinkCount { get; set; }
+
+		[System.Runtime.InteropServices.DispId(168)]
+		public virtual extern C_OLEDragMODE OLEDragMode { get; set; }
+
+		[System.Runtime.InteropServices.DispId(169)]
+		public virtual extern C_OLEDropMode OLEDropMode { get; set; }
+
+		[System.Runtime.InteropServices.DispId(170)]
+		public virtual extern MDrawPicture MDPicture { get; set; }
+
+		[System.Runtime.InteropServices.DispId(171)]
+		public virtual extern System.String FileDescription { get; set; }
+
+		[System.Runtime.InteropServices.DispId(172)]
+		public virtual extern System.Int16 FontCharSet { get; set; }
+
+		[System.Runtime.InteropServices.DispId(173)]
+		public virtual extern System.Int32 ObjResolution { get; set; }
+
+		[System.Runtime.InteropServices.DispId(174)]
+		public virtual extern C_GridLine GridStyle { get; set; }
+
+		[System.Runtime.InteropServices.DispId(175), System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern System.UInt32 GridColor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(176)]
+		public virtual extern System.Boolean ZoomCentering { get; set; }
+
+		[System.Runtime.InteropServices.DispId(177)]
+		public virtual extern System.Int32 JPGQuality { get; set; }
+
+		[System.Runtime.InteropServices.DispId(179)]
+		public virtual extern System.Single ZoomFactor { get; set; }
+
+		[System.Runtime.InteropServices.DispId(180)]
+		public virtual extern C_ScaleUnits ScaleUnits { get; set; }
+
+		[System.Runtime.InteropServices.DispId(183)]
+		public virtual extern System.Int16 UndoAvailable { get; set; }
+
+		[System.Runtime.InteropServices.DispId(184)]
+		public virtual extern System.Int16 RedoAvailable { get; set; }
+
+		[System.Runtime.InteropServices.DispId(185)]
+		public virtual extern stdole.StdPicture ObjPicture { get; set; }
+
+		[System.Runtime.InteropServices.DispId(186)]
+		public virtual extern C_HotKeys HotKeys { get; set; }
+
+		[System.Runtime.InteropServices.DispId(187)]
+		public virtual extern System.Boolean WarningForUnsupportedOperatingSystem { get; set; }
+
+		[System.Runtime.InteropServices.DispId(-514)]
+		public virtual extern System.Boolean Enabled { get; set; }
+
+		[System.Runtime.InteropServices.DispId(-515)]
+		public virtual extern System.Int32 hWnd { get; set; }
+
+		[System.Runtime.InteropServices.DispId(-520)]
+		public virtual extern C_Appearance Appearance { get; set; }
+
+		[System.Runtime.InteropServices.DispId(-504)]
+		public virtual extern C_BorderStyle BorderStyle { get; set; }
+
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[System.Runtime.CompilerServices.SpecialName]
+		[System.Runtime.InteropServices.DispId(121)]
+		public virtual extern System.Int32 get_ObjCount(System.Int32 hnd);
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[System.Runtime.CompilerServices.SpecialName]
+		[System.Runtime.InteropServices.DispId(121)]
+		public virtual extern void set_ObjCount(System.Int32 hnd, System.Int32 p1);
 	}
 }

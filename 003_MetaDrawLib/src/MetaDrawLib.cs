@@ -45,4 +45,28 @@ namespace MetaDrawLib
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         public virtual extern IEnumerator GetEnumerator();
     }
+
+    /// <summary>
+    /// Coclass interfaces: each carries its class's default interface under the same Guid, and
+    /// CoClass names the class that "new" on the interface creates.
+    /// </summary>
+    [ComImport, Guid("32308202-644D-A583-AD61-00403333EC93"), CoClass(typeof(MDDataObjectClass))]
+    public interface MDDataObject : IMDDataObject
+    {
+    }
+
+    [ComImport, Guid("32308204-644D-A583-AD61-00403333EC93"), CoClass(typeof(MDDataObjectFilesClass))]
+    public interface MDDataObjectFiles : IMDDataObjectFiles
+    {
+    }
+
+    [ComImport, Guid("32308206-644D-A583-AD61-00403333EC93"), CoClass(typeof(MDrawPictureClass))]
+    public interface MDrawPicture : IMDrawPicture
+    {
+    }
+
+    [ComImport, Guid("644D8001-3033-A583-AD61-00403333EC93"), CoClass(typeof(MetaDrawClass))]
+    public interface MetaDraw : _DMetaDraw, _DMetaDrawEvents_Event
+    {
+    }
 }

@@ -321,5 +321,408 @@ namespace MetaDrawLib
 
 		[PreserveSig, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime), DispId(-552)]
 		void AboutBox();
+
+		/// <summary>
+		/// Properties: each is one DispId for its get and put halves. OLE_COLOR values cross as uint and
+		/// pictures as stdole.StdPicture; the wrapper converts both to the Forms types.
+		/// </summary>
+		[DispId(1)]
+		int Version { get; set; }
+
+		[DispId(2)]
+		StdPicture Picture { get; set; }
+
+		[DispId(3)]
+		StdPicture PictureClip { get; set; }
+
+		[DispId(4)]
+		StdPicture PictureImage { get; set; }
+
+		[DispId(5)]
+		C_PictureType PictureType { get; set; }
+
+		[DispId(6)]
+		bool PictureChanged { get; set; }
+
+		[DispId(7)]
+		float PicXOfs { get; set; }
+
+		[DispId(8)]
+		float PicYOfs { get; set; }
+
+		[DispId(9)]
+		float PicXSize { get; set; }
+
+		[DispId(10)]
+		float PicYSize { get; set; }
+
+		[DispId(11)]
+		int PicLeft { get; set; }
+
+		[DispId(12)]
+		int PicTop { get; set; }
+
+		[DispId(13)]
+		int PicWidth { get; set; }
+
+		[DispId(14)]
+		int PicHeight { get; set; }
+
+		[DispId(15)]
+		float OrigWidth { get; set; }
+
+		[DispId(16)]
+		float OrigHeight { get; set; }
+
+		[DispId(17)]
+		int PictureOptions { get; set; }
+
+		[DispId(18)]
+		short HitSensitivity { get; set; }
+
+		[DispId(19), ComAliasName("stdole.OLE_COLOR")]
+		uint PicBackColor { get; set; }
+
+		[DispId(20), ComAliasName("stdole.OLE_COLOR")]
+		uint PicBorderColor { get; set; }
+
+		[DispId(21)]
+		C_ScrollBars ScrollBars { get; set; }
+
+		[DispId(22)]
+		bool ScrollCheck { get; set; }
+
+		[DispId(23)]
+		C_ScrollMouse ScrollMouse { get; set; }
+
+		[DispId(24)]
+		bool ScrollKeyboard { get; set; }
+
+		[DispId(25)]
+		C_GridStyle GridShow { get; set; }
+
+		[DispId(26)]
+		bool GridAlign { get; set; }
+
+		[DispId(27)]
+		int GridWidth { get; set; }
+
+		[DispId(28)]
+		int GridHeight { get; set; }
+
+		[DispId(29)]
+		float MarkerSize { get; set; }
+
+		[DispId(30)]
+		StdPicture MouseCursor { get; set; }
+
+		[DispId(31)]
+		C_MousePointer MousePointer { get; set; }
+
+		[DispId(32)]
+		C_AutoScale AutoScale { get; set; }
+
+		[DispId(33)]
+		C_DropMode DropMode { get; set; }
+
+		[DispId(34)]
+		C_EditMode EditMode { get; set; }
+
+		[DispId(35)]
+		int EditFlags { get; set; }
+
+		[DispId(36)]
+		int EventMask { get; set; }
+
+		[DispId(37)]
+		bool HotSpots { get; set; }
+
+		[DispId(38)]
+		bool Redraw { get; set; }
+
+		[DispId(39)]
+		C_Repaint Repaint { get; set; }
+
+		[DispId(40)]
+		C_OpenDraw OpenDraw { get; set; }
+
+		[DispId(41)]
+		bool ShowInvisible { get; set; }
+
+		[DispId(42)]
+		float ClipLeft { get; set; }
+
+		[DispId(43)]
+		float ClipTop { get; set; }
+
+		[DispId(44)]
+		float ClipWidth { get; set; }
+
+		[DispId(45)]
+		float ClipHeight { get; set; }
+
+		[DispId(46)]
+		int ExportLeft { get; set; }
+
+		[DispId(47)]
+		int ExportTop { get; set; }
+
+		[DispId(48)]
+		int ExportWidth { get; set; }
+
+		[DispId(49)]
+		int ExportHeight { get; set; }
+
+		[DispId(50)]
+		int ExportOptions { get; set; }
+
+		[DispId(51)]
+		int ExportDC { get; set; }
+
+		[DispId(52)]
+		int hDC { get; set; }
+
+		[DispId(53)]
+		int hPal { get; set; }
+
+		[DispId(54)]
+		C_DrawMode DrawMode { get; set; }
+
+		[DispId(55)]
+		C_BackStyles BackStyle { get; set; }
+
+		[DispId(56), ComAliasName("stdole.OLE_COLOR")]
+		uint BackColor { get; set; }
+
+		[DispId(57)]
+		C_LineStyle LineStyle { get; set; }
+
+		[DispId(58)]
+		float LineWidth { get; set; }
+
+		[DispId(59), ComAliasName("stdole.OLE_COLOR")]
+		uint LineColor { get; set; }
+
+		[DispId(60)]
+		C_FillStyle FillStyle { get; set; }
+
+		[DispId(61), ComAliasName("stdole.OLE_COLOR")]
+		uint FillColor { get; set; }
+
+		[DispId(62)]
+		StdPicture FillPattern { get; set; }
+
+		[DispId(63)]
+		float FontOrient { get; set; }
+
+		[DispId(64)]
+		bool FontBold { get; set; }
+
+		[DispId(65)]
+		bool FontItalic { get; set; }
+
+		[DispId(66)]
+		bool FontStrikethru { get; set; }
+
+		[DispId(67)]
+		bool FontUnderline { get; set; }
+
+		[DispId(68)]
+		float FontSize { get; set; }
+
+		[DispId(69)]
+		float FontWidth { get; set; }
+
+		[DispId(70)]
+		string FontName { get; set; }
+
+		[DispId(71), ComAliasName("stdole.OLE_COLOR")]
+		uint TextColor { get; set; }
+
+		[DispId(72)]
+		C_TextStyle TextStyle { get; set; }
+
+		[DispId(73)]
+		C_TextHAlign TextHAlign { get; set; }
+
+		[DispId(74)]
+		C_TextVAlign TextVAlign { get; set; }
+
+		[DispId(75)]
+		string Text { get; set; }
+
+		[DispId(76)]
+		int Current { get; set; }
+
+		[DispId(77)]
+		C_Action Action { get; set; }
+
+		[DispId(78)]
+		int ObjNumber { get; set; }
+
+		[DispId(79)]
+		string ObjTag { get; set; }
+
+		[DispId(80)]
+		string ObjURL { get; set; }
+
+		[DispId(81)]
+		short ObjType { get; set; }
+
+		[DispId(82)]
+		short ObjStatus { get; set; }
+
+		[DispId(83)]
+		bool ObjVisible { get; set; }
+
+		[DispId(84)]
+		short ObjHotSpot { get; set; }
+
+		[DispId(85)]
+		bool ObjSelected { get; set; }
+
+		[DispId(86)]
+		bool ObjOpened { get; set; }
+
+		[DispId(87)]
+		float ObjRotation { get; set; }
+
+		[DispId(88)]
+		C_ObjMove ObjMove { get; set; }
+
+		[DispId(89)]
+		int ObjLeft { get; set; }
+
+		[DispId(90)]
+		int ObjTop { get; set; }
+
+		[DispId(91)]
+		int ObjRight { get; set; }
+
+		[DispId(92)]
+		int ObjBottom { get; set; }
+
+		[DispId(93)]
+		C_GradientStyle GradientStyle { get; set; }
+
+		[DispId(94)]
+		StdPicture BackPicture { get; set; }
+
+		[DispId(95)]
+		C_BackPictureAlignment BackPictureAlignment { get; set; }
+
+		[DispId(96)]
+		bool TransparentBackground { get; set; }
+
+		[DispId(97)]
+		string WebTargetFrame { get; set; }
+
+		[DispId(98)]
+		string WebURLBase { get; set; }
+
+		[DispId(135)]
+		short PictureTarget { get; set; }
+
+		[DispId(136)]
+		short ObjTagsCount { get; set; }
+
+		[DispId(139)]
+		int LinkLabel { get; set; }
+
+		[DispId(145)]
+		short ObjShadow { get; set; }
+
+		[DispId(146), ComAliasName("stdole.OLE_COLOR")]
+		uint ObjShadowColor { get; set; }
+
+		[DispId(147)]
+		int ObjShadowOfsX { get; set; }
+
+		[DispId(148)]
+		int ObjShadowOfsY { get; set; }
+
+		[DispId(149)]
+		short UndoLevels { get; set; }
+
+		[DispId(150)]
+		bool UndoGrouping { get; set; }
+
+		[DispId(157)]
+		C_Modification Modifications { get; set; }
+
+		[DispId(158)]
+		float DXFScaleFactor { get; set; }
+
+		[DispId(162)]
+		short ObjLinkCount { get; set; }
+
+		[DispId(168)]
+		C_OLEDragMODE OLEDragMode { get; set; }
+
+		[DispId(169)]
+		C_OLEDropMode OLEDropMode { get; set; }
+
+		[DispId(170)]
+		MDrawPicture MDPicture { get; set; }
+
+		[DispId(171)]
+		string FileDescription { get; set; }
+
+		[DispId(172)]
+		short FontCharSet { get; set; }
+
+		[DispId(173)]
+		int ObjResolution { get; set; }
+
+		[DispId(174)]
+		C_GridLine GridStyle { get; set; }
+
+		[DispId(175), ComAliasName("stdole.OLE_COLOR")]
+		uint GridColor { get; set; }
+
+		[DispId(176)]
+		bool ZoomCentering { get; set; }
+
+		[DispId(177)]
+		int JPGQuality { get; set; }
+
+		[DispId(179)]
+		float ZoomFactor { get; set; }
+
+		[DispId(180)]
+		C_ScaleUnits ScaleUnits { get; set; }
+
+		[DispId(183)]
+		short UndoAvailable { get; set; }
+
+		[DispId(184)]
+		short RedoAvailable { get; set; }
+
+		[DispId(185)]
+		StdPicture ObjPicture { get; set; }
+
+		[DispId(186)]
+		C_HotKeys HotKeys { get; set; }
+
+		[DispId(187)]
+		bool WarningForUnsupportedOperatingSystem { get; set; }
+
+		[DispId(-514)]
+		bool Enabled { get; set; }
+
+		[DispId(-515)]
+		int hWnd { get; set; }
+
+		[DispId(-520)]
+		C_Appearance Appearance { get; set; }
+
+		[DispId(-504)]
+		C_BorderStyle BorderStyle { get; set; }
+
+		[PreserveSig, SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime), DispId(121)]
+		int get_ObjCount(int hnd);
+
+		[PreserveSig, SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime), DispId(121)]
+		void set_ObjCount(int hnd, [In] int p1);
 	}
 }

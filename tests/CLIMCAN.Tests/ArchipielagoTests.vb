@@ -1,0 +1,61 @@
+Public Class AxMetaDrawTests
+
+    <Test>
+    Public Sub UnMiembroSinControlNombraElMiembro()
+        Using mapa As New AxMetaDrawLib.AxMetaDraw()
+            Dim ex As Exception = Assert.Throws(Of AxMetaDrawLib.AxMetaDraw.InvalidActiveXStateException)(Sub() mapa.FindObjectTags("*", "Tenerife", 0))
+            StringAssert.Contains("FindObjectTags", ex.Message)
+        End Using
+    End Sub
+
+End Class
+
+Public Class ArchipielagoTests
+    Inherits ConFormulario
+
+    <Test>
+    Public Sub ArrancaConElArchipielagoYSinIsla()
+        Assert.AreEqual(7, f.IslasToolStripMenuItem.DropDownItems.OfType(Of ToolStripMenuItem)().Count(Function(i) Archipielago.FindObjectTags("Isla", i.Text, 0) <> 0))
+        Assert.AreEqual(2, Isla.Picture.Height)
+        Assert.IsTrue(f.uiButtonPluviometrica.Checked)
+        Assert.AreEqual("", f.uiLabIsla.Text)
+        Assert.AreEqual(0, f.uiListMunicipios.Items.Count)
+    End Sub
+
+    <Test>
+    Public Sub PasarSobreUnaIslaMuestraSuNombreYDejarlaLoQuita()
+        Pasar(Archipielago, "Tenerife")
+        Dim p As Point = Punto(Archipielago, "Tenerife")
+        Assert.IsTrue(f.uicIsla.Visible)
+        Assert.AreEqual("Tenerife", f.uicIsla.Text)
+        Assert.AreEqual(p.Y - 10 - f.uicIsla.Height, f.uicIsla.Top)
+        Assert.IsTrue(Marcado(Archipielago, "Tenerife"))
+
+        Dejar(Archipielago)
+        Assert.IsFalse(f.uicIsla.Visible)
+        Assert.IsFalse(Marcado(Archipielago, "Tenerife"))
+
+        ' The selected island stays highlighted when the pointer leaves it.
+        Clic(Archipielago, "Tenerife")
+        Pasar(Archipielago, "Tenerife")
+        Dejar(Archipielago)
+        Assert.IsTrue(Marcado(Archipielago, "Tenerife"))
+    End Sub
+
+    <Test>
+    Public Sub ElegirUnaIslaCargaSuMapaYSusMunicipios()
+        Clic(Archipielago, "Tenerife")
+        Assert.AreEqual("Tenerife", f.uiLabIsla.Text)
+        Assert.AreEqual(31, f.uiListMunicipios.Items.Count)
+        Assert.Contains("La Laguna", f.uiListMunicipios.Items)
+        Assert.AreNotEqual(0, Isla.FindObjectTags("Municipio", "Tegueste", 0))
+
+        f.LanzaroteToolStripMenuItem.PerformClick()
+        Assert.AreEqual("Lanzarote", f.uiLabIsla.Text)
+        Assert.AreEqual(7, f.uiListMunicipios.Items.Count)
+        Assert.AreNotEqual(0, Isla.FindObjectTags("Municipio", "La Graciosa", 0))
+        Assert.IsTrue(Marcado(Archipielago, "Lanzarote"))
+        Assert.IsFalse(Marcado(Archipielago, "Tenerife"))
+    End Sub
+
+End Class
