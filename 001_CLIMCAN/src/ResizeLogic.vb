@@ -28,7 +28,8 @@ Public Module ResizeLogic
     Public Sub ResizeControls(ByVal panel As Control)
         Dim d As Design = Nothing
         fontSize = 0
-        If Not designs.TryGetValue(panel, d) Then
+        ' A panel with no area (a minimised window) is left as it is, so that it scales back when restored.
+        If Not designs.TryGetValue(panel, d) OrElse panel.Width = 0 OrElse panel.Height = 0 Then
             Exit Sub
         End If
 

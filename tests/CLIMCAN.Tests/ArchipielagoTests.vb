@@ -8,6 +8,17 @@ Public Class AxMetaDrawTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub UnEventoDevuelveAlControlLoQueCambiaElManejador()
+        Using mapa As New AxMetaDrawLib.AxMetaDraw()
+            AddHandler mapa.OnHotSpot, Sub(sender, e) e.state = CShort(MetaDrawLib.C_HotSpotEvent.EHS_USERCURSOR)
+            Dim estado As Short = CShort(MetaDrawLib.C_HotSpotEvent.EHS_ENTER)
+            Dim sumidero As MetaDrawLib._DMetaDrawEvents = New AxMetaDrawLib.AxMetaDrawEventMulticaster(mapa)
+            sumidero.OnHotSpot(10, 20, estado)
+            Assert.AreEqual(CShort(MetaDrawLib.C_HotSpotEvent.EHS_USERCURSOR), estado)
+        End Using
+    End Sub
+
 End Class
 
 Public Class ArchipielagoTests

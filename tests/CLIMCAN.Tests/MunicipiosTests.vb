@@ -58,6 +58,11 @@ Public Class MunicipiosTests
         f.uiNumericUpDownCota.UpButton()
         Assert.AreEqual(Zona("P3", "Subhúmeda"), f.uiLabelPlu.Text)
         Assert.AreEqual(Zona("T2", "Templada"), f.uiLabelTer.Text)
+
+        ' Typed: the box's text, then the key that is let go.
+        f.uiNumericUpDownCota.Text = "300"
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.uiNumericUpDownCota, New Object() {New KeyEventArgs(Keys.D0)})
+        Assert.AreEqual(Zona("P2", "Semiárida"), f.uiLabelPlu.Text)
     End Sub
 
     <Test>
