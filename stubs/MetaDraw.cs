@@ -86,7 +86,8 @@ namespace AxMetaDrawLib
         /// </summary>
         public int FindObjectTags(string szTagName, object varTagVal, int nOptions)
         {
-            current = 1 + objects.FindIndex(o => o.TagName.Length > 0 && (szTagName == "*" || o.TagName == szTagName) && o.TagValue == Convert.ToString(varTagVal));
+            string value = Convert.ToString(varTagVal);
+            current = 1 + objects.FindIndex(o => o.TagName.Length > 0 && (szTagName == "*" || o.TagName == szTagName) && o.TagValue == value);
             return current;
         }
 

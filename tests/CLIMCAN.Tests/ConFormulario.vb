@@ -55,8 +55,11 @@ Public MustInherit Class ConFormulario
                          CInt((mapa.ClientSize.Height - CInt(tam(2)) * escala) / 2 + xy.Average(Function(p) p(1)) * escala))
     End Function
 
-    Private Shared Sub Raton(ByVal mapa As Control, ByVal evento As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mapa, New Object() {e})
+    ''' <summary>
+    ''' Raises a mouse or key event on a control, as the user's hand does.
+    ''' </summary>
+    Protected Shared Sub Raton(ByVal control As Control, ByVal evento As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
         Application.DoEvents()
     End Sub
 

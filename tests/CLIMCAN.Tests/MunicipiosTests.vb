@@ -61,7 +61,7 @@ Public Class MunicipiosTests
 
         ' Typed: the box's text, then the key that is let go.
         f.uiNumericUpDownCota.Text = "300"
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.uiNumericUpDownCota, New Object() {New KeyEventArgs(Keys.D0)})
+        Raton(f.uiNumericUpDownCota, "OnKeyUp", New KeyEventArgs(Keys.D0))
         Assert.AreEqual(Zona("P2", "Semiárida"), f.uiLabelPlu.Text)
     End Sub
 
