@@ -26,7 +26,6 @@ Public Class CoolPrintPreviewDialog
         Dim impresion As New Printing.PrintDocument
         impresion.PrinterSettings = Document.PrinterSettings
         impresion.DefaultPageSettings = Document.DefaultPageSettings
-        impresion.PrintController = New Printing.StandardPrintController
         AddHandler impresion.PrintPage, Sub(o, hoja)
                                             hoja.Graphics.DrawImage(paginas(pagina).Image, hoja.PageBounds)
                                             pagina += 1
