@@ -159,10 +159,12 @@ Public Class Clima
         Dim cadena As String = ObtenerMunicipios(islaseleccionada)
 
         Dim muni As String
-        municipios = cadena.Split(CChar(";"))
-        For Each muni In municipios
-            uiListMunicipios.Items.Add(muni)
-        Next
+        If cadena IsNot Nothing Then
+            municipios = cadena.Split(CChar(";"))
+            For Each muni In municipios
+                uiListMunicipios.Items.Add(muni)
+            Next
+        End If
 
 
         ' The newly loaded picture has its own layer visibility, so the chosen view is applied
@@ -599,6 +601,7 @@ Public Class Clima
         Dim sf As StringFormat
         Dim sfR As StringFormat
 
+        ps.Dispose()
         ps = New Font("Arial", 16, FontStyle.Bold)
 
         rect = e.MarginBounds
@@ -617,6 +620,7 @@ Public Class Clima
         e.Graphics.DrawString("Caracterización Climática", ps, Brushes.Orange, rect)
 
 
+        ps.Dispose()
         ps = New Font("Arial", 16, FontStyle.Regular)
         rect.Y = rect.Y + 2 * rect.Height
         rect.X = rect.X + 40
@@ -625,6 +629,7 @@ Public Class Clima
         rect.Y = rect.Y + 6 * rect.Height
         e.Graphics.DrawString("Caracterización Resultante", ps, Brushes.Orange, rect)
 
+        ps.Dispose()
         ps = New Font("Arial", 14, FontStyle.Regular)
 
         e.Graphics.DrawString("Isla:", ps, Brushes.Black, rectTitle, sf)
@@ -633,6 +638,7 @@ Public Class Clima
         rectTitle.Y = rectTitle.Y + rectTitle.Height
         e.Graphics.DrawString("Cota (metros):", ps, Brushes.Black, rectTitle, sf)
 
+        ps.Dispose()
         ps = New Font("Arial", 14, FontStyle.Bold)
 
         e.Graphics.DrawString(uiLabIsla.Text, ps, Brushes.DarkBlue, rectP)
@@ -646,6 +652,7 @@ Public Class Clima
         rectTitle = New Rectangle(150, 435, 200, 140)
         rectTitle.Height = ps.Height + 10
 
+        ps.Dispose()
         ps = New Font("Arial", 14, FontStyle.Regular)
         e.Graphics.DrawString("Zona Pluviométrica:", ps, Brushes.Black, rectTitle, sf)
         rectTitle.Y = rectTitle.Y + rectTitle.Height
@@ -658,6 +665,7 @@ Public Class Clima
         rectP = New Rectangle(360, 443, 300, 140)
         rectP.Height = ps.Height + 10
 
+        ps.Dispose()
         ps = New Font("Arial", 14, FontStyle.Bold)
         e.Graphics.DrawString(uiLabelPlu.Text, ps, Brushes.DarkBlue, rectP)
         rectP.Y = rectP.Y + rectP.Height

@@ -67,6 +67,18 @@ Public Class ArchipielagoTests
         Assert.AreNotEqual(0, Isla.FindObjectTags("Municipio", "La Graciosa", 0))
         Assert.IsTrue(Marcado(Archipielago, "Lanzarote"))
         Assert.IsFalse(Marcado(Archipielago, "Tenerife"))
+
+        ' Without the municipalities file the island is still chosen, with an empty list, once the message is read.
+        Dim fichero As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Municipios.xml")
+        File.Move(fichero, fichero & ".bak")
+        Try
+            CuandoSeAbra(Of Form)(Sub(m) m.Close())
+            Clic(Archipielago, "Tenerife")
+        Finally
+            File.Move(fichero & ".bak", fichero)
+        End Try
+        Assert.AreEqual("Tenerife", f.uiLabIsla.Text)
+        Assert.AreEqual(0, f.uiListMunicipios.Items.Count)
     End Sub
 
 End Class

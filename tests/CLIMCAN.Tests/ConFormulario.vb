@@ -101,7 +101,7 @@ Public MustInherit Class ConFormulario
     Protected Shared Sub CuandoSeAbra(Of T As Form)(ByVal accion As Action(Of T))
         Dim reloj As New Timer With {.Interval = 100}
         AddHandler reloj.Tick, Sub()
-                                   Dim dialogo As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   Dim dialogo As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(d) d.Modal)
                                    If dialogo IsNot Nothing AndAlso dialogo.Visible Then
                                        reloj.Dispose()
                                        accion(dialogo)
