@@ -416,7 +416,7 @@ namespace AxMetaDrawLib
         
         /// <summary>
         /// The COM side is an unsigned OLE color. The getter converts it to Color through the
-        /// AxHost helper, and the setter converts back and casts to uint.
+        /// AxHost helper, and the setter converts back.
         /// </summary>
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), DispId(19), ComAliasName("System.UInt32")]
         public virtual System.Drawing.Color PicBackColor {
@@ -425,18 +425,16 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("PicBackColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                // The explicit Color cast only restates the helper's return type and has no effect
-                // on the value.
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.PicBackColor)));
+                return GetColorFromOleColor(this.ocx.PicBackColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("PicBackColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                // The uint cast matches the COM signature. The helper yields an OLE color value,
-                // and system colors may map to an OLE system-color code rather than plain RGB.
-                this.ocx.PicBackColor = ((uint)(GetOleColorFromColor(value)));
+                // The helper yields an OLE color value, and system colors may map to an OLE
+                // system-color code rather than plain RGB.
+                this.ocx.PicBackColor = GetOleColorFromColor(value);
             }
         }
         
@@ -450,14 +448,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("PicBorderColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.PicBorderColor)));
+                return GetColorFromOleColor(this.ocx.PicBorderColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("PicBorderColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.PicBorderColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.PicBorderColor = GetOleColorFromColor(value);
             }
         }
         
@@ -706,10 +704,6 @@ namespace AxMetaDrawLib
             }
         }
         
-        /// <summary>
-        /// The getter casts the result to C_DropMode again. The cast has no effect on the value but
-        /// is kept in the form the interface produced.
-        /// </summary>
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), DispId(33)]
         public virtual MetaDrawLib.C_DropMode DropMode {
             get {
@@ -717,7 +711,7 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("DropMode", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((MetaDrawLib.C_DropMode)(this.ocx.DropMode));
+                return this.ocx.DropMode;
             }
             set {
                 if ((this.ocx == null))
@@ -739,9 +733,7 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlEditMode", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                // The cast repeats the enum type of the COM property and does not change the
-                // value.
-                return ((MetaDrawLib.C_EditMode)(this.ocx.EditMode));
+                return this.ocx.EditMode;
             }
             set {
                 if ((this.ocx == null))
@@ -1186,14 +1178,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlBackColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.BackColor)));
+                return GetColorFromOleColor(this.ocx.BackColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlBackColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BackColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.BackColor = GetOleColorFromColor(value);
             }
         }
         
@@ -1250,14 +1242,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("LineColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.LineColor)));
+                return GetColorFromOleColor(this.ocx.LineColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("LineColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.LineColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.LineColor = GetOleColorFromColor(value);
             }
         }
         
@@ -1289,14 +1281,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("FillColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.FillColor)));
+                return GetColorFromOleColor(this.ocx.FillColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("FillColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FillColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.FillColor = GetOleColorFromColor(value);
             }
         }
         
@@ -1482,14 +1474,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("TextColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.TextColor)));
+                return GetColorFromOleColor(this.ocx.TextColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("TextColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.TextColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.TextColor = GetOleColorFromColor(value);
             }
         }
         
@@ -1589,9 +1581,6 @@ namespace AxMetaDrawLib
             }
         }
         
-        /// <summary>
-        /// The getter repeats the enum cast of the COM property.
-        /// </summary>
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), DispId(77)]
         public virtual MetaDrawLib.C_Action Action {
             get {
@@ -1599,7 +1588,7 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("Action", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((MetaDrawLib.C_Action)(this.ocx.Action));
+                return this.ocx.Action;
             }
             set {
                 if ((this.ocx == null))
@@ -2099,14 +2088,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ObjShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.ObjShadowColor)));
+                return GetColorFromOleColor(this.ocx.ObjShadowColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("ObjShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ObjShadowColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.ObjShadowColor = GetOleColorFromColor(value);
             }
         }
         
@@ -2395,14 +2384,14 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("GridColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(GetColorFromOleColor(this.ocx.GridColor)));
+                return GetColorFromOleColor(this.ocx.GridColor);
             }
             set {
                 if ((this.ocx == null))
                 {
                     throw new AxHost.InvalidActiveXStateException("GridColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.GridColor = ((uint)(GetOleColorFromColor(value)));
+                this.ocx.GridColor = GetOleColorFromColor(value);
             }
         }
         
@@ -2656,9 +2645,6 @@ namespace AxMetaDrawLib
             }
         }
         
-        /// <summary>
-        /// The getter repeats the enum cast of the COM property.
-        /// </summary>
         [Bindable(BindableSupport.Yes), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), DispId(-504)]
         public virtual MetaDrawLib.C_BorderStyle BorderStyle {
             get {
@@ -2666,7 +2652,7 @@ namespace AxMetaDrawLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderStyle", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((MetaDrawLib.C_BorderStyle)(this.ocx.BorderStyle));
+                return this.ocx.BorderStyle;
             }
             set {
                 if ((this.ocx == null))

@@ -377,15 +377,13 @@ namespace AxMetaDrawLib
             object[] var_parameters = new object[] {
                     vtVar,
                     nPicDst,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
+                    System.Reflection.Missing.Value};
             // GetMethod looks the method up by name alone. If the interface gained an overload
             // with the same name, the lookup would throw an AmbiguousMatchException.
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("LoadPicture");
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("LoadPicture");
             // The unboxing cast requires the returned value to be a boxed int, matching the
             // interface's return type.
-            int var_result = ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+            return ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         /// <summary>
         /// Typed overload with every argument supplied, called directly on the interface.
@@ -396,8 +394,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("LoadPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.LoadPicture(vtVar, nPicDst, nPicType);
-            return var_result;
+            return this.ocx.LoadPicture(vtVar, nPicDst, nPicType);
         }
         
 
@@ -414,14 +411,13 @@ namespace AxMetaDrawLib
             object[] var_parameters = new object[] {
                     vtVar,
                     nPicDst,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("SavePicture");
-            object var_invoke_result = var_invoke_method.Invoke(this.ocx, var_parameters);
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("SavePicture");
+            var_invoke_method.Invoke(this.ocx, var_parameters);
             // Invoke writes by-reference results back into the parameter array, so the updated
             // value is copied from slot 0 into the caller's ref argument. Without this step the
             // caller would never see the control's output.
-            vtVar = ((object)(var_parameters[0]));
+            vtVar = var_parameters[0];
         }
         public virtual void SavePicture(ref object vtVar, short nPicDst, object nPicType)
         {
@@ -441,8 +437,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("RMArrangeObjects", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.RMArrangeObjects(nFlags);
-            return var_result;
+            return this.ocx.RMArrangeObjects(nFlags);
         }
         /// <summary>
         /// Indexed property accessors appear as get_/set_ methods because C# cannot declare indexed
@@ -455,8 +450,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ObjLinks", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_ObjLinks(nIndex);
-            return var_result;
+            return this.ocx.get_ObjLinks(nIndex);
         }
         public virtual void set_ObjLinks(short nIndex, int param0)
         {
@@ -476,8 +470,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ObjectHitMarker", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.ObjectHitMarker(posX, posY, crdType);
-            return var_result;
+            return this.ocx.ObjectHitMarker(posX, posY, crdType);
         }
         public virtual float GetGrayScaleValue(int x1, int y1, int x2, int y2, short crdType)
         {
@@ -485,9 +478,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetGrayScaleValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The cast restates the float return type and does not change the value.
-            float var_result = ((float)(this.ocx.GetGrayScaleValue(x1, y1, x2, y2, crdType)));
-            return var_result;
+            return this.ocx.GetGrayScaleValue(x1, y1, x2, y2, crdType);
         }
         public virtual System.Drawing.Color get_LinkSymbolColor(short nIndex)
         {
@@ -495,8 +486,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkSymbolColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint var_result = this.ocx.get_LinkSymbolColor(nIndex);
-            return ((System.Drawing.Color)(AxHost.GetColorFromOleColor(var_result)));
+            return AxHost.GetColorFromOleColor(this.ocx.get_LinkSymbolColor(nIndex));
         }
         /// <summary>
         /// The setter takes a raw OLE color uint while the getter returns Color, so callers must
@@ -524,8 +514,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_MarkerColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint var_result = this.ocx.get_MarkerColor(type);
-            return ((System.Drawing.Color)(AxHost.GetColorFromOleColor(var_result)));
+            return AxHost.GetColorFromOleColor(this.ocx.get_MarkerColor(type));
         }
         /// <summary>
         /// As with set_LinkSymbolColor, the value is a raw OLE color and is not converted from
@@ -551,12 +540,10 @@ namespace AxMetaDrawLib
             }
             object[] var_parameters = new object[] {
                     strMapName,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("CreateImageMap");
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("CreateImageMap");
             // The string cast requires the COM return to be a string or null.
-            string var_result = ((string)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+            return ((string)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual string CreateImageMap(string strMapName, object nPicSrc)
         {
@@ -564,8 +551,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("CreateImageMap", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string var_result = this.ocx.CreateImageMap(strMapName, nPicSrc);
-            return var_result;
+            return this.ocx.CreateImageMap(strMapName, nPicSrc);
         }
         /// <summary>
         /// Omits the optional destination argument and uses reflection so Missing.Value can fill
@@ -580,11 +566,9 @@ namespace AxMetaDrawLib
             object[] var_parameters = new object[] {
                     varSource,
                     varMapType,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("ReadImageMap");
-            int var_result = ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("ReadImageMap");
+            return ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual int ReadImageMap(object varSource, object varMapType, object nPicDst)
         {
@@ -592,8 +576,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ReadImageMap", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.ReadImageMap(varSource, varMapType, nPicDst);
-            return var_result;
+            return this.ocx.ReadImageMap(varSource, varMapType, nPicDst);
         }
         
 
@@ -626,8 +609,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LogicToClientY", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_LogicToClientY(index);
-            return var_result;
+            return this.ocx.get_LogicToClientY(index);
         }
         public virtual void set_LogicToClientY(int index, int param0)
         {
@@ -643,8 +625,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkStyle", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.get_LinkStyle(nIndex);
-            return var_result;
+            return this.ocx.get_LinkStyle(nIndex);
         }
         public virtual void set_LinkStyle(short nIndex, short param0)
         {
@@ -660,8 +641,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float var_result = ((float)(this.ocx.get_LinkWidth(nIndex)));
-            return var_result;
+            return this.ocx.get_LinkWidth(nIndex);
         }
         public virtual void set_LinkWidth(short nIndex, float param0)
         {
@@ -677,8 +657,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkLength", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float var_result = ((float)(this.ocx.get_LinkLength(nIndex)));
-            return var_result;
+            return this.ocx.get_LinkLength(nIndex);
         }
         public virtual void set_LinkLength(short nIndex, float param0)
         {
@@ -694,8 +673,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkFlags", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.get_LinkFlags(nIndex);
-            return var_result;
+            return this.ocx.get_LinkFlags(nIndex);
         }
         public virtual void set_LinkFlags(short nIndex, short param0)
         {
@@ -711,8 +689,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LinkObject", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_LinkObject(nIndex);
-            return var_result;
+            return this.ocx.get_LinkObject(nIndex);
         }
         public virtual void set_LinkObject(short nIndex, int param0)
         {
@@ -732,8 +709,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ObjTags", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object var_result = this.ocx.get_ObjTags(tagName);
-            return var_result;
+            return this.ocx.get_ObjTags(tagName);
         }
         public virtual void set_ObjTags(string tagName, object param0)
         {
@@ -754,13 +730,11 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("get_ClientWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("get_ClientWidth");
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("get_ClientWidth");
             // The unboxing cast requires a float, so a COM return of any other numeric type would
             // fail here.
-            float var_result = ((float)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+            return ((float)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual float get_ClientWidth(object nArea)
         {
@@ -768,8 +742,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ClientWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float var_result = ((float)(this.ocx.get_ClientWidth(nArea)));
-            return var_result;
+            return this.ocx.get_ClientWidth(nArea);
         }
         public virtual float get_ClientHeight()
         {
@@ -778,11 +751,9 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("get_ClientHeight", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("get_ClientHeight");
-            float var_result = ((float)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("get_ClientHeight");
+            return ((float)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual float get_ClientHeight(object nArea)
         {
@@ -790,8 +761,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ClientHeight", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float var_result = ((float)(this.ocx.get_ClientHeight(nArea)));
-            return var_result;
+            return this.ocx.get_ClientHeight(nArea);
         }
         /// <summary>
         /// The default color is a raw OLE color uint, while the result is converted to Color.
@@ -802,8 +772,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ChooseColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint var_result = this.ocx.ChooseColor(clDefColor);
-            return ((System.Drawing.Color)(AxHost.GetColorFromOleColor(var_result)));
+            return AxHost.GetColorFromOleColor(this.ocx.ChooseColor(clDefColor));
         }
         public virtual string get_ObjTagsName(short nIndex)
         {
@@ -811,8 +780,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ObjTagsName", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string var_result = this.ocx.get_ObjTagsName(nIndex);
-            return var_result;
+            return this.ocx.get_ObjTagsName(nIndex);
         }
         public virtual void set_ObjTagsName(short nIndex, string param0)
         {
@@ -828,8 +796,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ObjTagsValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object var_result = this.ocx.get_ObjTagsValue(nIndex);
-            return var_result;
+            return this.ocx.get_ObjTagsValue(nIndex);
         }
         public virtual void set_ObjTagsValue(short nIndex, object param0)
         {
@@ -849,8 +816,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetParamsEx", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.GetParamsEx(parFirst, parNum, ref parArr, crdType);
-            return var_result;
+            return this.ocx.GetParamsEx(parFirst, parNum, ref parArr, crdType);
         }
         /// <summary>
         /// Omits the optional trailing parameter through reflection. The nine-slot array mirrors
@@ -871,11 +837,9 @@ namespace AxMetaDrawLib
                     minX,
                     minY,
                     mode,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("ArrangeObjects");
-            int var_result = ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("ArrangeObjects");
+            return ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual int ArrangeObjects(int oBJHANDLE, int left, int top, int right, int bottom, int minX, int minY, short mode, object nParam)
         {
@@ -883,8 +847,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ArrangeObjects", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.ArrangeObjects(oBJHANDLE, left, top, right, bottom, minX, minY, mode, nParam);
-            return var_result;
+            return this.ocx.ArrangeObjects(oBJHANDLE, left, top, right, bottom, minX, minY, mode, nParam);
         }
         /// <summary>
         /// The input Image is converted to an OLE picture and the result back to an Image. A null
@@ -899,8 +862,7 @@ namespace AxMetaDrawLib
             // The cast requires the helper's object to implement StdPicture. NoiseReduction and
             // Vectorize rely on the same conversion.
             stdole.StdPicture var_pPicture_cast = ((stdole.StdPicture)(AxHost.GetIPictureFromPicture(pPicture)));
-            stdole.StdPicture var_result = this.ocx.ColorReduction(var_pPicture_cast, nNumColors);
-            return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(var_result)));
+            return AxHost.GetPictureFromIPicture(this.ocx.ColorReduction(var_pPicture_cast, nNumColors));
         }
         public virtual System.Drawing.Image NoiseReduction(System.Drawing.Image pPicture, int nXNoise, int nYNoise)
         {
@@ -909,8 +871,7 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("NoiseReduction", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             stdole.StdPicture var_pPicture_cast = ((stdole.StdPicture)(AxHost.GetIPictureFromPicture(pPicture)));
-            stdole.StdPicture var_result = this.ocx.NoiseReduction(var_pPicture_cast, nXNoise, nYNoise);
-            return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(var_result)));
+            return AxHost.GetPictureFromIPicture(this.ocx.NoiseReduction(var_pPicture_cast, nXNoise, nYNoise));
         }
         public virtual System.Drawing.Image Vectorize(System.Drawing.Image pPicture, int nMinPointSize)
         {
@@ -919,8 +880,7 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("Vectorize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             stdole.StdPicture var_pPicture_cast = ((stdole.StdPicture)(AxHost.GetIPictureFromPicture(pPicture)));
-            stdole.StdPicture var_result = this.ocx.Vectorize(var_pPicture_cast, nMinPointSize);
-            return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(var_result)));
+            return AxHost.GetPictureFromIPicture(this.ocx.Vectorize(var_pPicture_cast, nMinPointSize));
         }
         /// <summary>
         /// The no-argument forms of Undo and Redo omit the level through reflection. The control
@@ -933,12 +893,10 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("Undo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("Undo");
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("Undo");
             // The unboxing cast requires a short return.
-            short var_result = ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+            return ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual short Undo(object nLevel)
         {
@@ -946,8 +904,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("Undo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.Undo(nLevel);
-            return var_result;
+            return this.ocx.Undo(nLevel);
         }
         public virtual short Redo()
         {
@@ -956,11 +913,9 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("Redo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("Redo");
-            short var_result = ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("Redo");
+            return ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual short Redo(object nLevel)
         {
@@ -968,8 +923,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("Redo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.Redo(nLevel);
-            return var_result;
+            return this.ocx.Redo(nLevel);
         }
         /// <summary>
         /// Omits the optional options argument through reflection.
@@ -981,11 +935,9 @@ namespace AxMetaDrawLib
                 throw new AxHost.InvalidActiveXStateException("EmbeddedControls", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("EmbeddedControls");
-            int var_result = ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("EmbeddedControls");
+            return ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual int EmbeddedControls(object nOptions)
         {
@@ -993,8 +945,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("EmbeddedControls", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.EmbeddedControls(nOptions);
-            return var_result;
+            return this.ocx.EmbeddedControls(nOptions);
         }
         public virtual int ObjectsInRect(int x1, int y1, int x2, int y2, short crdType)
         {
@@ -1002,8 +953,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ObjectsInRect", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.ObjectsInRect(x1, y1, x2, y2, crdType);
-            return var_result;
+            return this.ocx.ObjectsInRect(x1, y1, x2, y2, crdType);
         }
         public virtual int ObjectsOverlappedBy(int hndObj, short nOptions)
         {
@@ -1011,8 +961,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ObjectsOverlappedBy", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.ObjectsOverlappedBy(hndObj, nOptions);
-            return var_result;
+            return this.ocx.ObjectsOverlappedBy(hndObj, nOptions);
         }
         public virtual int ChangeLogicalCoords(int picLeft, int picTop, int picWidth, int picHeight, short crdType)
         {
@@ -1020,8 +969,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ChangeLogicalCoords", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.ChangeLogicalCoords(picLeft, picTop, picWidth, picHeight, crdType);
-            return var_result;
+            return this.ocx.ChangeLogicalCoords(picLeft, picTop, picWidth, picHeight, crdType);
         }
         public virtual void Clear()
         {
@@ -1101,8 +1049,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetParams", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.GetParams(parFirst, parNum, ref parArr, crdType);
-            return var_result;
+            return this.ocx.GetParams(parFirst, parNum, ref parArr, crdType);
         }
         public virtual int SetParams(int parFirst, int parNum, object parArr, short crdType)
         {
@@ -1110,8 +1057,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("SetParams", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.SetParams(parFirst, parNum, parArr, crdType);
-            return var_result;
+            return this.ocx.SetParams(parFirst, parNum, parArr, crdType);
         }
         /// <summary>
         /// The offsets are passed by reference, so the control may adjust them and the caller sees
@@ -1123,8 +1069,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("MoveObjects", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.MoveObjects(ref ofsX, ref ofsY, crdType);
-            return var_result;
+            return this.ocx.MoveObjects(ref ofsX, ref ofsY, crdType);
         }
         public virtual void RotateObjects(int x, int y, float fAngle, short crdType)
         {
@@ -1140,8 +1085,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("WebGoBack", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.WebGoBack();
-            return var_result;
+            return this.ocx.WebGoBack();
         }
         public virtual short WebGoForward()
         {
@@ -1149,8 +1093,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("WebGoForward", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.WebGoForward();
-            return var_result;
+            return this.ocx.WebGoForward();
         }
         public virtual short WebNavigate(string uRL, object targetFrame, object hLNF)
         {
@@ -1158,8 +1101,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("WebNavigate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.WebNavigate(uRL, targetFrame, hLNF);
-            return var_result;
+            return this.ocx.WebNavigate(uRL, targetFrame, hLNF);
         }
         public virtual short LoadData(string szFlName)
         {
@@ -1167,8 +1109,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("LoadData", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.LoadData(szFlName);
-            return var_result;
+            return this.ocx.LoadData(szFlName);
         }
         public virtual short SaveData(string szFlName)
         {
@@ -1176,8 +1117,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("SaveData", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.SaveData(szFlName);
-            return var_result;
+            return this.ocx.SaveData(szFlName);
         }
         public virtual int FindObjectTags(string szTagName, object varTagVal, int nOptions)
         {
@@ -1185,8 +1125,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("FindObjectTags", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.FindObjectTags(szTagName, varTagVal, nOptions);
-            return var_result;
+            return this.ocx.FindObjectTags(szTagName, varTagVal, nOptions);
         }
         public virtual short ObjectsHitTest(int posX, int posY, short crdType)
         {
@@ -1194,8 +1133,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("ObjectsHitTest", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.ObjectsHitTest(posX, posY, crdType);
-            return var_result;
+            return this.ocx.ObjectsHitTest(posX, posY, crdType);
         }
         /// <summary>
         /// This overload omits the picture source through reflection.
@@ -1208,11 +1146,9 @@ namespace AxMetaDrawLib
             }
             object[] var_parameters = new object[] {
                     clBrdMask,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("CopyToClipboard");
-            short var_result = ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("CopyToClipboard");
+            return ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual short CopyToClipboard(short clBrdMask, object picSrc)
         {
@@ -1220,8 +1156,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("CopyToClipboard", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.CopyToClipboard(clBrdMask, picSrc);
-            return var_result;
+            return this.ocx.CopyToClipboard(clBrdMask, picSrc);
         }
         /// <summary>
         /// This overload omits the destination through reflection.
@@ -1234,11 +1169,9 @@ namespace AxMetaDrawLib
             }
             object[] var_parameters = new object[] {
                     clBrdMask,
-                    ((object)(System.Reflection.Missing.Value))};
-            System.Type var_type = typeof(MetaDrawLib._DMetaDraw);
-            System.Reflection.MethodInfo var_invoke_method = var_type.GetMethod("PasteFromClipboard");
-            short var_result = ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
-            return var_result;
+                    System.Reflection.Missing.Value};
+            System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("PasteFromClipboard");
+            return ((short)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
         public virtual short PasteFromClipboard(short clBrdMask, object picDst)
         {
@@ -1246,8 +1179,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("PasteFromClipboard", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short var_result = this.ocx.PasteFromClipboard(clBrdMask, picDst);
-            return var_result;
+            return this.ocx.PasteFromClipboard(clBrdMask, picDst);
         }
         public virtual void RotatePicture(short nFlags)
         {
@@ -1263,8 +1195,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ObjCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_ObjCount(hnd);
-            return var_result;
+            return this.ocx.get_ObjCount(hnd);
         }
         public virtual void set_ObjCount(int hnd, int param0)
         {
@@ -1280,8 +1211,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ClientToLogicX", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_ClientToLogicX(index);
-            return var_result;
+            return this.ocx.get_ClientToLogicX(index);
         }
         public virtual void set_ClientToLogicX(int index, int param0)
         {
@@ -1297,8 +1227,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ClientToLogicY", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_ClientToLogicY(index);
-            return var_result;
+            return this.ocx.get_ClientToLogicY(index);
         }
         public virtual void set_ClientToLogicY(int index, int param0)
         {
@@ -1314,8 +1243,7 @@ namespace AxMetaDrawLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_LogicToClientX", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int var_result = this.ocx.get_LogicToClientX(index);
-            return var_result;
+            return this.ocx.get_LogicToClientX(index);
         }
         public virtual void set_LogicToClientX(int index, int param0)
         {
