@@ -822,14 +822,14 @@ namespace AxMetaDrawLib
         /// Omits the optional trailing parameter through reflection. The nine-slot array mirrors
         /// the parameter order exactly, and reordering any slot would shift the arguments.
         /// </summary>
-        public virtual int ArrangeObjects(int oBJHANDLE, int left, int top, int right, int bottom, int minX, int minY, short mode)
+        public virtual int ArrangeObjects(int objHandle, int left, int top, int right, int bottom, int minX, int minY, short mode)
         {
             if ((this.ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("ArrangeObjects", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] var_parameters = new object[] {
-                    oBJHANDLE,
+                    objHandle,
                     left,
                     top,
                     right,
@@ -841,13 +841,13 @@ namespace AxMetaDrawLib
             System.Reflection.MethodInfo var_invoke_method = typeof(MetaDrawLib._DMetaDraw).GetMethod("ArrangeObjects");
             return ((int)(var_invoke_method.Invoke(this.ocx, var_parameters)));
         }
-        public virtual int ArrangeObjects(int oBJHANDLE, int left, int top, int right, int bottom, int minX, int minY, short mode, object nParam)
+        public virtual int ArrangeObjects(int objHandle, int left, int top, int right, int bottom, int minX, int minY, short mode, object nParam)
         {
             if ((this.ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("ArrangeObjects", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ArrangeObjects(oBJHANDLE, left, top, right, bottom, minX, minY, mode, nParam);
+            return this.ocx.ArrangeObjects(objHandle, left, top, right, bottom, minX, minY, mode, nParam);
         }
         /// <summary>
         /// The input Image is converted to an OLE picture and the result back to an Image. A null
@@ -995,13 +995,13 @@ namespace AxMetaDrawLib
             }
             this.ocx.AddObjectDefault(objType);
         }
-        public virtual void RemoveObject(int oBJHANDLE)
+        public virtual void RemoveObject(int objHandle)
         {
             if ((this.ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveObject", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.RemoveObject(oBJHANDLE);
+            this.ocx.RemoveObject(objHandle);
         }
         /// <summary>
         /// The four edges are returned through ref parameters, so their incoming values may be
@@ -1095,13 +1095,13 @@ namespace AxMetaDrawLib
             }
             return this.ocx.WebGoForward();
         }
-        public virtual short WebNavigate(string uRL, object targetFrame, object hLNF)
+        public virtual short WebNavigate(string url, object targetFrame, object hlnf)
         {
             if ((this.ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("WebNavigate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.WebNavigate(uRL, targetFrame, hLNF);
+            return this.ocx.WebNavigate(url, targetFrame, hlnf);
         }
         public virtual short LoadData(string szFlName)
         {

@@ -417,46 +417,46 @@ namespace AxMetaDrawLib
 
         public virtual void OLEDragDrop(ref MetaDrawLib.MDDataObject data, ref int effect, short button, short shift, int x, int y)
         {
-            _DMetaDrawEvents_OLEDragDropEvent oLEDragDropEvent = new _DMetaDrawEvents_OLEDragDropEvent(data, effect, button, shift, x, y);
-            this.parent.RaiseOnOLEDragDrop(this.parent, oLEDragDropEvent);
-            data = oLEDragDropEvent.data;
-            effect = oLEDragDropEvent.effect;
+            _DMetaDrawEvents_OLEDragDropEvent oleDragDropEvent = new _DMetaDrawEvents_OLEDragDropEvent(data, effect, button, shift, x, y);
+            this.parent.RaiseOnOLEDragDrop(this.parent, oleDragDropEvent);
+            data = oleDragDropEvent.data;
+            effect = oleDragDropEvent.effect;
         }
 
         public virtual void OLEDragOver(ref MetaDrawLib.MDDataObject data, ref int effect, short button, short shift, int x, int y, short state)
         {
-            _DMetaDrawEvents_OLEDragOverEvent oLEDragOverEvent = new _DMetaDrawEvents_OLEDragOverEvent(data, effect, button, shift, x, y, state);
-            this.parent.RaiseOnOLEDragOver(this.parent, oLEDragOverEvent);
-            data = oLEDragOverEvent.data;
-            effect = oLEDragOverEvent.effect;
+            _DMetaDrawEvents_OLEDragOverEvent oleDragOverEvent = new _DMetaDrawEvents_OLEDragOverEvent(data, effect, button, shift, x, y, state);
+            this.parent.RaiseOnOLEDragOver(this.parent, oleDragOverEvent);
+            data = oleDragOverEvent.data;
+            effect = oleDragOverEvent.effect;
         }
 
         public virtual void OLEGiveFeedback(int effect, ref bool defaultCursors)
         {
-            _DMetaDrawEvents_OLEGiveFeedbackEvent oLEGiveFeedbackEvent = new _DMetaDrawEvents_OLEGiveFeedbackEvent(effect, defaultCursors);
-            this.parent.RaiseOnOLEGiveFeedback(this.parent, oLEGiveFeedbackEvent);
-            defaultCursors = oLEGiveFeedbackEvent.defaultCursors;
+            _DMetaDrawEvents_OLEGiveFeedbackEvent oleGiveFeedbackEvent = new _DMetaDrawEvents_OLEGiveFeedbackEvent(effect, defaultCursors);
+            this.parent.RaiseOnOLEGiveFeedback(this.parent, oleGiveFeedbackEvent);
+            defaultCursors = oleGiveFeedbackEvent.defaultCursors;
         }
 
         public virtual void OLEStartDrag(ref MetaDrawLib.MDDataObject data, ref int allowedEffects)
         {
-            _DMetaDrawEvents_OLEStartDragEvent oLEStartDragEvent = new _DMetaDrawEvents_OLEStartDragEvent(data, allowedEffects);
-            this.parent.RaiseOnOLEStartDrag(this.parent, oLEStartDragEvent);
-            data = oLEStartDragEvent.data;
-            allowedEffects = oLEStartDragEvent.allowedEffects;
+            _DMetaDrawEvents_OLEStartDragEvent oleStartDragEvent = new _DMetaDrawEvents_OLEStartDragEvent(data, allowedEffects);
+            this.parent.RaiseOnOLEStartDrag(this.parent, oleStartDragEvent);
+            data = oleStartDragEvent.data;
+            allowedEffects = oleStartDragEvent.allowedEffects;
         }
 
         public virtual void OLESetData(MetaDrawLib.MDDataObject data, short dataFormat)
         {
-            _DMetaDrawEvents_OLESetDataEvent oLESetDataEvent = new _DMetaDrawEvents_OLESetDataEvent(data, dataFormat);
-            this.parent.RaiseOnOLESetData(this.parent, oLESetDataEvent);
+            _DMetaDrawEvents_OLESetDataEvent oleSetDataEvent = new _DMetaDrawEvents_OLESetDataEvent(data, dataFormat);
+            this.parent.RaiseOnOLESetData(this.parent, oleSetDataEvent);
         }
 
         public virtual void OLECompleteDrag(ref int effect)
         {
-            _DMetaDrawEvents_OLECompleteDragEvent oLECompleteDragEvent = new _DMetaDrawEvents_OLECompleteDragEvent(effect);
-            this.parent.RaiseOnOLECompleteDrag(this.parent, oLECompleteDragEvent);
-            effect = oLECompleteDragEvent.effect;
+            _DMetaDrawEvents_OLECompleteDragEvent oleCompleteDragEvent = new _DMetaDrawEvents_OLECompleteDragEvent(effect);
+            this.parent.RaiseOnOLECompleteDrag(this.parent, oleCompleteDragEvent);
+            effect = oleCompleteDragEvent.effect;
         }
 
         public virtual void HitObjectDouble(int x, int y)

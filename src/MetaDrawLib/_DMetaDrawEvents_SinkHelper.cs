@@ -60,51 +60,51 @@ namespace MetaDrawLib
         /// The key code is passed by ref. A handler that changes it sends the new value back to the
         /// component through COM.
         /// </summary>
-        public void KeyDown(ref short a, short b)
+        public void KeyDown(ref short KeyCode, short Shift)
         {
             if (this.m_KeyDownDelegate != null)
             {
-                this.m_KeyDownDelegate(ref a, b);
+                this.m_KeyDownDelegate(ref KeyCode, Shift);
             }
         }
 
-        public void KeyPress(ref short a)
+        public void KeyPress(ref short KeyAscii)
         {
             if (this.m_KeyPressDelegate != null)
             {
-                this.m_KeyPressDelegate(ref a);
+                this.m_KeyPressDelegate(ref KeyAscii);
             }
         }
 
-        public void KeyUp(ref short a, short b)
+        public void KeyUp(ref short KeyCode, short Shift)
         {
             if (this.m_KeyUpDelegate != null)
             {
-                this.m_KeyUpDelegate(ref a, b);
+                this.m_KeyUpDelegate(ref KeyCode, Shift);
             }
         }
 
-        public void MouseDown(short a, short b, int c, int d)
+        public void MouseDown(short Button, short Shift, int X, int Y)
         {
             if (this.m_MouseDownDelegate != null)
             {
-                this.m_MouseDownDelegate(a, b, c, d);
+                this.m_MouseDownDelegate(Button, Shift, X, Y);
             }
         }
 
-        public void MouseMove(short a, short b, int c, int d)
+        public void MouseMove(short Button, short Shift, int X, int Y)
         {
             if (this.m_MouseMoveDelegate != null)
             {
-                this.m_MouseMoveDelegate(a, b, c, d);
+                this.m_MouseMoveDelegate(Button, Shift, X, Y);
             }
         }
 
-        public void MouseUp(short a, short b, int c, int d)
+        public void MouseUp(short Button, short Shift, int X, int Y)
         {
             if (this.m_MouseUpDelegate != null)
             {
-                this.m_MouseUpDelegate(a, b, c, d);
+                this.m_MouseUpDelegate(Button, Shift, X, Y);
             }
         }
 
@@ -116,19 +116,19 @@ namespace MetaDrawLib
             }
         }
 
-        public void Change(short a)
+        public void Change(short ChangeType)
         {
             if (this.m_ChangeDelegate != null)
             {
-                this.m_ChangeDelegate(a);
+                this.m_ChangeDelegate(ChangeType);
             }
         }
 
-        public void HitObject(int a, int b)
+        public void HitObject(int X, int Y)
         {
             if (this.m_HitObjectDelegate != null)
             {
-                this.m_HitObjectDelegate(a, b);
+                this.m_HitObjectDelegate(X, Y);
             }
         }
 
@@ -136,22 +136,22 @@ namespace MetaDrawLib
         /// The last argument is by ref, so a handler's write to it goes back to the component. If
         /// no handler is attached, the component gets back the value it sent.
         /// </summary>
-        public void OnHotSpot(int a, int b, ref short c)
+        public void OnHotSpot(int X, int Y, ref short State)
         {
             if (this.m_OnHotSpotDelegate != null)
             {
-                this.m_OnHotSpotDelegate(a, b, ref c);
+                this.m_OnHotSpotDelegate(X, Y, ref State);
             }
         }
 
         /// <summary>
         /// The second argument is by ref, so a handler's write to it goes back to the component.
         /// </summary>
-        public void Export(int a, ref short b)
+        public void Export(int ObjNum, ref short State)
         {
             if (this.m_ExportDelegate != null)
             {
-                this.m_ExportDelegate(a, ref b);
+                this.m_ExportDelegate(ObjNum, ref State);
             }
         }
 
@@ -159,19 +159,19 @@ namespace MetaDrawLib
         /// The path string is passed through as it arrives, with no null check. The final by-ref
         /// argument carries the handler's answer back to the component.
         /// </summary>
-        public void DropFile(int a, int b, string c, ref short d)
+        public void DropFile(int X, int Y, string FName, ref short FIndex)
         {
             if (this.m_DropFileDelegate != null)
             {
-                this.m_DropFileDelegate(a, b, c, ref d);
+                this.m_DropFileDelegate(X, Y, FName, ref FIndex);
             }
         }
 
-        public void MouseWheel(short a, short b, short c, int d, int e)
+        public void MouseWheel(short Button, short Shift, short Delta, int X, int Y)
         {
             if (this.m_MouseWheelDelegate != null)
             {
-                this.m_MouseWheelDelegate(a, b, c, d, e);
+                this.m_MouseWheelDelegate(Button, Shift, Delta, X, Y);
             }
         }
 
@@ -179,11 +179,11 @@ namespace MetaDrawLib
         /// The data object and the effect value are by ref. A handler that replaces either changes
         /// what the component sees after the call.
         /// </summary>
-        public void OLEDragDrop(ref MDDataObject a, ref int b, short c, short d, int e, int f)
+        public void OLEDragDrop(ref MDDataObject data, ref int Effect, short Button, short Shift, int X, int Y)
         {
             if (this.m_OLEDragDropDelegate != null)
             {
-                this.m_OLEDragDropDelegate(ref a, ref b, c, d, e, f);
+                this.m_OLEDragDropDelegate(ref data, ref Effect, Button, Shift, X, Y);
             }
         }
 
@@ -192,11 +192,11 @@ namespace MetaDrawLib
         /// component. This event can fire many times during one drag, so handlers should return
         /// quickly.
         /// </summary>
-        public void OLEDragOver(ref MDDataObject a, ref int b, short c, short d, int e, int f, short g)
+        public void OLEDragOver(ref MDDataObject data, ref int Effect, short Button, short Shift, int X, int Y, short State)
         {
             if (this.m_OLEDragOverDelegate != null)
             {
-                this.m_OLEDragOverDelegate(ref a, ref b, c, d, e, f, g);
+                this.m_OLEDragOverDelegate(ref data, ref Effect, Button, Shift, X, Y, State);
             }
         }
 
@@ -204,11 +204,11 @@ namespace MetaDrawLib
         /// The by-ref flag carries the handler's choice back to the component. If no handler is
         /// attached, the flag is left as passed in.
         /// </summary>
-        public void OLEGiveFeedback(int a, ref bool b)
+        public void OLEGiveFeedback(int Effect, ref bool DefaultCursors)
         {
             if (this.m_OLEGiveFeedbackDelegate != null)
             {
-                this.m_OLEGiveFeedbackDelegate(a, ref b);
+                this.m_OLEGiveFeedbackDelegate(Effect, ref DefaultCursors);
             }
         }
 
@@ -216,11 +216,11 @@ namespace MetaDrawLib
         /// The handler can set the data object and the allowed effects by ref before the drag
         /// starts.
         /// </summary>
-        public void OLEStartDrag(ref MDDataObject a, ref int b)
+        public void OLEStartDrag(ref MDDataObject data, ref int AllowedEffects)
         {
             if (this.m_OLEStartDragDelegate != null)
             {
-                this.m_OLEStartDragDelegate(ref a, ref b);
+                this.m_OLEStartDragDelegate(ref data, ref AllowedEffects);
             }
         }
 
@@ -228,11 +228,11 @@ namespace MetaDrawLib
         /// The data object is passed by value here, unlike the other drag events, so replacing the
         /// reference inside the handler does not reach the component.
         /// </summary>
-        public void OLESetData(MDDataObject a, short b)
+        public void OLESetData(MDDataObject data, short DataFormat)
         {
             if (this.m_OLESetDataDelegate != null)
             {
-                this.m_OLESetDataDelegate(a, b);
+                this.m_OLESetDataDelegate(data, DataFormat);
             }
         }
 
@@ -240,19 +240,19 @@ namespace MetaDrawLib
         /// The final effect is by ref, so a handler may change it and the component sees the new
         /// value.
         /// </summary>
-        public void OLECompleteDrag(ref int a)
+        public void OLECompleteDrag(ref int Effect)
         {
             if (this.m_OLECompleteDragDelegate != null)
             {
-                this.m_OLECompleteDragDelegate(ref a);
+                this.m_OLECompleteDragDelegate(ref Effect);
             }
         }
 
-        public void HitObjectDouble(int a, int b)
+        public void HitObjectDouble(int X, int Y)
         {
             if (this.m_HitObjectDoubleDelegate != null)
             {
-                this.m_HitObjectDoubleDelegate(a, b);
+                this.m_HitObjectDoubleDelegate(X, Y);
             }
         }
 
