@@ -61,13 +61,13 @@ Public Class Clima
         uicIsla.Top = e.y - 10 - uicIsla.Height
 
         Select Case e.state
-            Case 0
+            Case MetaDrawLib.C_HotSpotEvent.EHS_ENTER
                 'Entrando en la isla
                 uicIsla.Text = uiAxMetaDrawArchipielago.ObjTag
                 uiAxMetaDrawArchipielago.ObjVisible = True
                 uicIsla.Visible = True
 
-            Case 1
+            Case MetaDrawLib.C_HotSpotEvent.EHS_LEAVE
                 'Saliendo de la isla
                 If Not islaseleccionada = uiAxMetaDrawArchipielago.ObjTag Then
                     ' When the pointer leaves, the island stays highlighted only if it is the
@@ -152,7 +152,7 @@ Public Class Clima
         Me.Refresh()
 
         'Activamos la ficha
-        uiAxMetaDrawIsla.LoadPicture(String.Format(AppDomain.CurrentDomain.BaseDirectory & "Imagenes\{0}.mdp", uiAxMetaDrawArchipielago.ObjTag), 0)
+        uiAxMetaDrawIsla.LoadPicture(String.Format(AppDomain.CurrentDomain.BaseDirectory & "Imagenes\{0}.mdp", uiAxMetaDrawArchipielago.ObjTag), MetaDrawLib.C_PictureDest.PIC_PICTURE)
 
         Dim municipios As String()
         municipios = Nothing
@@ -404,7 +404,7 @@ Public Class Clima
         uiLabelMunicipio.Top = e.y - 10 - uiLabelMunicipio.Height
 
         Select Case e.state
-            Case 0
+            Case MetaDrawLib.C_HotSpotEvent.EHS_ENTER
                 'Entrando en la isla
                 uiLabelMunicipio.Text = uiAxMetaDrawIsla.ObjTag
                 uiAxMetaDrawIsla.ObjVisible = True
@@ -439,7 +439,7 @@ Public Class Clima
                     End If
                 End If
 
-            Case 1
+            Case MetaDrawLib.C_HotSpotEvent.EHS_LEAVE
                 'Saliendo de la isla
                 If Not municipioseleccionado = uiAxMetaDrawIsla.ObjTag Then
                     ' When the pointer leaves, the selected municipality stays highlighted.
@@ -545,7 +545,7 @@ Public Class Clima
             uiListMunicipios.Font = New Font(f.Name, 14, FontStyle.Regular)
         End If
         ' Column width grows by 250 px per 14 pt. For example, 14 pt gives 250 and 7 pt gives 125.
-        uiListMunicipios.ColumnWidth = CType(uiListMunicipios.Font.Size * 250 \ 14, Int64)
+        uiListMunicipios.ColumnWidth = uiListMunicipios.Font.Size * 250 \ 14
 
     End Sub
 
